@@ -1,0 +1,13 @@
+Public Class navegadorWeb
+
+    Private Sub navegadorWeb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        WebBrowser1.ScriptErrorsSuppressed = True
+        ' Blocks the UI thread for five seconds.
+        System.Threading.Thread.Sleep(5000)
+        System.Windows.Forms.Application.DoEvents()
+        ' Keystroke goes to whichever control has focus.
+        System.Windows.Forms.SendKeys.Send("{PGDN}")
+
+    End Sub
+
+End Class
