@@ -54,4 +54,13 @@ Partial Public Class Migracion
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Replaces the branch catalog with the Access one while esperePlis1 shows its progress.
+    ''' </summary>
+    Private Sub Migracion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        esperePlis1.Show()
+        esperePlis1.EliminarDBArticulosSQL()
+        esperePlis1.AgregarDBArticulosSQL()
+    End Sub
+
 End Class

@@ -9,6 +9,24 @@ Partial Public Class Remitos
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Remitos
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(284, 261)
+        Me.Name = "Remitos"
+        Me.Text = "Remitos"
+        Me.ResumeLayout(False)
+
+    End Sub
+
     'CONEXIONES A BANCOS DE DATOS Y AL SERVIDOR DE SQL
     Dim conexart As New OleDbConnection("Provider=Microsoft.JET.OLEDB.4.0;Data Source=\\SERVIDOR\AA.NET\Bases\Articulos.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
     ''' <summary>
@@ -45,6 +63,10 @@ Partial Public Class Remitos
             ' In Finally so the base form is still disposed when disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
+    End Sub
+
+    Private Sub Remitos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = Today.ToShortDateString()
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 Public Class esperePlis1
 
     Dim conexart As New OleDbConnection("Provider=Microsoft.JET.OLEDB.4.0;Data Source=\\Servidor\AA.NET\Bases\Articulos.mdb;Jet OLEDB:Database Password=DB_PASSWORD")
-    Dim conexsql1 As New MySqlConnection("Server=203.0.113.10; Database=sucursal1; Uid=sucursal1; Pwd=DB_PASSWORD ;sslmode=none;")
+    Dim conexsql1 As New MySqlConnection(My.Settings.conexSQL1)
 
     Private Sub esperePlis1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid stays hidden and serves as the data source for the copy; its column names come

@@ -139,6 +139,16 @@ Namespace My
                 Return CType(Me("conexFacturas"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1; Database=sucursal1; Uid=sucursal1; Pwd=DB_PASSWORD ;sslmode=none;")>  _
+        Public ReadOnly Property conexSQL1() As String
+            Get
+                Return CType(Me("conexSQL1"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

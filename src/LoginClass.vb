@@ -1,0 +1,3 @@
+Public Class LoginClass
+
+End Class

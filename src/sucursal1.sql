@@ -1,0 +1,26 @@
+-- Tabla articulos de la base de la sucursal: las columnas que copia esperePlis1.AgregarDBArticulosSQL.
+CREATE TABLE IF NOT EXISTS articulos (
+  cod_art VARCHAR(20) NOT NULL PRIMARY KEY,
+  descripcion VARCHAR(100),
+  codprov VARCHAR(20),
+  codprov1 VARCHAR(20),
+  desprov VARCHAR(100),
+  codrubro VARCHAR(20),
+  desrubro VARCHAR(100),
+  codlab VARCHAR(20),
+  deslab VARCHAR(100),
+  stock DOUBLE NOT NULL DEFAULT 0,
+  stockmin VARCHAR(20),
+  fechaact VARCHAR(20),
+  costo DOUBLE NOT NULL DEFAULT 0,
+  flete DOUBLE NOT NULL DEFAULT 0,
+  otros DOUBLE NOT NULL DEFAULT 0,
+  va1 DOUBLE NOT NULL DEFAULT 0,
+  iva1 DOUBLE NOT NULL DEFAULT 0,
+  neto1 DOUBLE NOT NULL DEFAULT 0,
+  va2 DOUBLE NOT NULL DEFAULT 0,
+  iva2 DOUBLE NOT NULL DEFAULT 0,
+  neto2 DOUBLE NOT NULL DEFAULT 0,
+  codbarra VARCHAR(30),
+  costototal DOUBLE NOT NULL DEFAULT 0
+);
