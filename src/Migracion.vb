@@ -939,7 +939,6 @@ Partial Public Class Migracion
 
     End Sub
 
-
     ''' <summary>
     ''' Declaring controls WithEvents lets Handles clauses attach to them, and removing it from a
     ''' control breaks every handler written against that control.

@@ -894,7 +894,6 @@ Partial Public Class Presupuestos
 
     End Sub
 
-
     ''' <summary>
     ''' Friend WithEvents lets the Handles clauses of the event procedures bind to these controls.
     ''' Assigning another control to one of these fields moves its handlers to the new control.
