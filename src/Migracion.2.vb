@@ -33,7 +33,7 @@ Partial Public Class Migracion
     ''' <summary>
     ''' The MySQL target is the branch database that the Access data is moved into.
     ''' </summary>
-    Private conexsql1 As New MySqlConnection("Server=203.0.113.10; Database=sucursal1; Uid=sucursal1; Pwd=YOUR_PASSWORD ;sslmode=none;")
+    Private conexsql1 As New MySqlConnection("Server=203.0.113.10; Database=sucursal1; Uid=sucursal1; Pwd=YOUR_PASSWORD ;sslmode=Required;")
 
     Public Sub New()
         InitializeComponent()

@@ -1063,9 +1063,11 @@ Partial Public Class Presupuestos
         Dim tabla As New DataTable
         Dim adaptador As New OleDbDataAdapter("SELECT * FROM articulos", conexart)
 
-        adaptador.Fill(tabla)
-
-        conexart.Close()
+        Try
+            adaptador.Fill(tabla)
+        Finally
+            conexart.Close()
+        End Try
 
         DataGridView1.DataSource = tabla
     End Sub

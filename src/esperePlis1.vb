@@ -22,9 +22,11 @@ Public Class esperePlis1
         Dim tabla As New DataTable
         Dim adaptador As New OleDbDataAdapter("SELECT * FROM articulos", conexart)
 
-        adaptador.Fill(tabla)
-
-        conexart.Close()
+        Try
+            adaptador.Fill(tabla)
+        Finally
+            conexart.Close()
+        End Try
 
         Return tabla
 
@@ -39,9 +41,11 @@ Public Class esperePlis1
         Dim cmd5 As MySqlCommand
 
         cmd5 = New MySqlCommand("DELETE FROM articulos", conexsql1)
-        cmd5.ExecuteNonQuery()
-
-        conexsql1.Close()
+        Try
+            cmd5.ExecuteNonQuery()
+        Finally
+            conexsql1.Close()
+        End Try
 
     End Function
 
@@ -95,10 +99,12 @@ Public Class esperePlis1
                 End With
 
             Next
+            Return True
         Catch ex As Exception
             ' The copy stops at the first failing row, and rows already inserted stay on the
-            ' server.
-            MsgBox("ERROR AL EXPORTAR ARTICULOS AL SERVIDOR SQL", vbCritical, "AVISO")
+            ' server; the message names the error and the caller gets False.
+            MsgBox("ERROR AL EXPORTAR ARTICULOS AL SERVIDOR SQL" & vbCrLf & ex.Message, vbCritical, "AVISO")
+            Return False
         Finally
             conexsql1.Close()
             ' The form closes whether the copy succeeded or failed.

@@ -1,6 +1,6 @@
 Public Class navegadorWeb
 
-    Private Sub navegadorWeb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub navegadorWeb_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         WebBrowser1.ScriptErrorsSuppressed = True
         ' Blocks the UI thread for five seconds.
         System.Threading.Thread.Sleep(5000)

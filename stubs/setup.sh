@@ -1,9 +1,17 @@
 #!/bin/sh
 # Stand-in databases for this machine (see README): starts MariaDB when it isn't running,
 # serves the Access file Articulos.mdb as database articulos (user jet, no password, with a
-# few sample rows) and creates the branch database sucursal1 from src/sucursal1.sql.
+# few sample rows) and creates the branch database sucursal1 from src/sucursal1.sql, whose
+# user connects only over TLS, as the program asks (a self-signed certificate).
 set -e
 cd "$(dirname "$0")"
+if [ ! -f /etc/mysql/mariadb.conf.d/90-tls.cnf ]; then
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=127.0.0.1 \
+    -keyout /etc/mysql/tls-key.pem -out /etc/mysql/tls-cert.pem 2>/dev/null
+  chown mysql /etc/mysql/tls-key.pem
+  printf '[mysqld]\nssl_cert=/etc/mysql/tls-cert.pem\nssl_key=/etc/mysql/tls-key.pem\n' > /etc/mysql/mariadb.conf.d/90-tls.cnf
+  service mariadb restart >/dev/null
+fi
 if ! mysqladmin ping >/dev/null 2>&1; then
   service mariadb start >/dev/null
 fi
@@ -12,7 +20,7 @@ CREATE DATABASE IF NOT EXISTS articulos;
 CREATE USER IF NOT EXISTS 'jet'@'127.0.0.1';
 GRANT ALL ON articulos.* TO 'jet'@'127.0.0.1';
 CREATE DATABASE IF NOT EXISTS sucursal1;
-CREATE USER IF NOT EXISTS 'sucursal1'@'127.0.0.1' IDENTIFIED BY 'DB_PASSWORD';
+CREATE USER IF NOT EXISTS 'sucursal1'@'127.0.0.1' IDENTIFIED BY 'DB_PASSWORD' REQUIRE SSL;
 GRANT ALL ON sucursal1.* TO 'sucursal1'@'127.0.0.1';
 SQL
 mysql articulos < ../src/sucursal1.sql

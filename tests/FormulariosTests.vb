@@ -2,7 +2,7 @@
 Public Class FormulariosTests
 
     Const Articulos As String = "Server=127.0.0.1;Database=articulos;Uid=jet;sslmode=none;"
-    Const Sucursal As String = "Server=127.0.0.1;Database=sucursal1;Uid=sucursal1;Pwd=DB_PASSWORD;sslmode=none;"
+    Const Sucursal As String = "Server=127.0.0.1;Database=sucursal1;Uid=sucursal1;Pwd=DB_PASSWORD;sslmode=Required;"
     Const Insertar As String = "INSERT INTO articulos (cod_art, descripcion, desprov, stock, costo, costototal) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)"
 
     Private Shared Function Leer(conexion As String, sql As String, ParamArray valores() As Object) As DataTable
@@ -77,6 +77,20 @@ Public Class FormulariosTests
         Dim copia = Leer(Sucursal, "SELECT cod_art, descripcion, desprov, stock, costo, costototal FROM articulos ORDER BY cod_art")
         Assert.That(copia.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)),
                     [Is].EqualTo({"A1|MARTILLO||2.5|100.25|110.5", "A2|CLAVOS|FERRETERIA SUR|40|3|3.3"}))
+    End Sub
+
+    ' An empty Access cell stops the copy: the caller gets False once the message is closed.
+    <Test>
+    Public Sub MigracionDevuelveFalseSiUnaFilaFalla()
+        Leer(Articulos, "UPDATE articulos SET costo = NULL WHERE cod_art = 'A2'")
+        Using aviso As New Timer With {.Interval = 100}
+            AddHandler aviso.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "AVISO")?.Close()
+            aviso.Start()
+            Dim espera As New esperePlis1
+            espera.Show()
+            espera.EliminarDBArticulosSQL()
+            Assert.That(espera.AgregarDBArticulosSQL(), [Is].False)
+        End Using
     End Sub
 
 End Class

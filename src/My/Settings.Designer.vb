@@ -57,7 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://wsaahomo.afip.gov.ar/ws/services/LoginCms")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://wsaa.afip.gov.ar/ws/services/LoginCms")>  _
         Public ReadOnly Property Sistema_WSAA_LoginCMSService() As String
             Get
                 Return CType(Me("Sistema_WSAA_LoginCMSService"),String)
@@ -143,7 +143,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1; Database=sucursal1; Uid=sucursal1; Pwd=DB_PASSWORD ;sslmode=none;")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1; Database=sucursal1; Uid=sucursal1; Pwd=DB_PASSWORD ;sslmode=Required;")>  _
         Public ReadOnly Property conexSQL1() As String
             Get
                 Return CType(Me("conexSQL1"),String)
